@@ -446,7 +446,7 @@ Public Class ConverterForm
                 If raioChar = "," Then raioChar = "."
                 raioString &= raioChar
             Next
-            raioNewrd = Val(raioString) * Math.Atan(1) / 1111.8 / 45
+            raioNewrd = Val(raioString) * Math.Atan(1) / 111.18 / 45
             Dim laterString As String = ""
             For n = 1 To Len(minutes.Text)
                 laterChar = Mid(minutes.Text, n, 1)
@@ -454,7 +454,7 @@ Public Class ConverterForm
                 laterString &= laterChar
             Next
 
-            latergrdNew = Val(laterString) * Math.Atan(1) / 1111.8 / 45
+            latergrdNew = Val(laterString) * Math.Atan(1) / 111.18 / 45
 
             cosLaterRaio = Math.Cos(latergrdNew)
             If Math.Sin(raioNewrd) = 0 Then
@@ -486,7 +486,7 @@ Public Class ConverterForm
             L2rd = L2grad * Math.Atan(1) / 45
 
             'Berechnung der kartesischen Koordinaten aus den Polkoordinaten und Umkehrung der Pollage
-            raioNew = Val(raioString) / 1111.8
+            raioNew = Val(raioString) / 111.18
             raioNewrd = (90 - raioNew) * Math.Atan(1) / 45
             BgradBack2 = Math.Cos(raioNewrd) * Math.Cos(poleLat * Math.Atan(1) / 45) * Math.Cos(L2rd) - Math.Sin(poleLat * Math.Atan(1) / 45) * Math.Sin(raioNewrd)
             If BgradBack2 = 1 Then
