@@ -1,7 +1,3 @@
-Imports System.Windows.Forms
-Imports converterFree
-Imports Xunit
-
 ''' <summary>
 ''' Drives the real ConverterForm as a user does: focus a box, type, click convert.
 ''' </summary>
@@ -16,6 +12,10 @@ Public Class ConverterFormTests
 
     Private Shared Function Box(f As ConverterForm, name As String) As Control
         Return f.Controls(name)
+    End Function
+
+    Private Shared Function Texts(f As ConverterForm, ParamArray names As String()) As String()
+        Return names.Select(Function(n) Box(f, n).Text).ToArray()
     End Function
 
     ''' <summary>Focuses focusName, then fills the named boxes in pairs and clicks convert.</summary>
@@ -50,18 +50,11 @@ Public Class ConverterFormTests
     Public Sub DecimalGivesDmsSectorMinutesRadiusAndCode()
         Using f = Shown()
             Convert(f, "lat", "lat", "3.800044", "lon", "11.500003")
-            Assert.Equal({" 3", " 48", " .15", " 11", " 30", " .01"},
-                         {"LatD", "LatM", "LatS", "LonD", "LonM", "LonS"}.Select(Function(n) Box(f, n).Text))
-            Assert.Equal(" 6", Box(f, "sector").Text)
-            Assert.Equal(" 2.303", Box(f, "minutes").Text)
-            Assert.Equal(" 7.19", Box(f, "radius").Text)
-            Assert.Equal("CM  m6:2  r7", Box(f, "shortcode").Text)
+            Assert.Equal({" 3", " 48", " .15", " 11", " 30", " .01"}, Texts(f, "LatD", "LatM", "LatS", "LonD", "LonM", "LonS"))
+            Assert.Equal({" 6", " 2.303", " 7.19", "CM  m6:2  r7"}, Texts(f, "sector", "minutes", "radius", "shortcode"))
 
             Convert(f, "lat", "lat", "4.800042", "lon", "11.5")
-            Assert.Equal(" 11", Box(f, "sector").Text)
-            Assert.Equal(" 51.833", Box(f, "minutes").Text)
-            Assert.Equal(" 104.382", Box(f, "radius").Text)
-            Assert.Equal("CM  m11:52  r104", Box(f, "shortcode").Text)
+            Assert.Equal({" 11", " 51.833", " 104.382", "CM  m11:52  r104"}, Texts(f, "sector", "minutes", "radius", "shortcode"))
         End Using
     End Sub
 
@@ -84,7 +77,7 @@ Public Class ConverterFormTests
                 Box(f, "lat").Text = wrong
                 CType(Box(f, "converta"), Button).PerformClick()
                 Assert.Equal("out of country", Box(f, "comentario").Text)
-                Assert.Equal({" 6", " 2.303", " 7.19"}, {"sector", "minutes", "radius"}.Select(Function(n) Box(f, n).Text))
+                Assert.Equal({" 6", " 2.303", " 7.19"}, Texts(f, "sector", "minutes", "radius"))
             Next
         End Using
     End Sub
@@ -121,7 +114,7 @@ Public Class ConverterFormTests
             Convert(f, "lat", "lat", "4.800042", "lon", "11.5")
             Box(f, "sector").Text = "0"
             f.reconvert()
-            Assert.Equal({" 3.8614", " 11.5205", "", ""}, {"lat", "lon", "minutes", "radius"}.Select(Function(n) Box(f, n).Text))
+            Assert.Equal({" 3.8614", " 11.5205", "", ""}, Texts(f, "lat", "lon", "minutes", "radius"))
         End Using
     End Sub
 End Class
