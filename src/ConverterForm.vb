@@ -202,7 +202,7 @@ Public Class ConverterForm
         ' same radius, shown as minutes in km.
         cosLater = Math.Cos(Rrd) * Math.Cos(Rrd) + Math.Sin(Rrd) * Math.Sin(Rrd) * Math.Cos(Later_rd)
 
-        If cosLater = 1 Then
+        If cosLater >= 1 Then
             Later_rd_B = 0
         ElseIf cosLater = -1 Then
             Later_rd_B = 4 * Math.Atan(1)
