@@ -4,21 +4,17 @@
 ''' </summary>
 Public Class ConverterForm
     Dim modus As String
-    Dim abramAlas As String
-    Dim user_ID As String
-    Dim city As String
-    Dim line As String
     'Variable declaration
     Dim latTop, latBottom, lonLeft, lonRight As Double
     Dim L2back As Double, BgradBack As Double
-    Dim poleLatRad, poleLonRad, latRad, lonRad, later, latergrd, latergrad, L2grad, raio As Double, radiograu As Double
+    Dim poleLatRad, poleLonRad, latRad, later, latergrd, latergrad, L2grad, raio As Double, radiograu As Double
     Dim poleLat As Double, poleLon As Double, latitude As Double, longitude As Double
-    Dim deltaLonRad As Double, cosR As Double, Rrd As Double, Rrdx As Double
+    Dim deltaLonRad As Double, cosR As Double, Rrd As Double
     Dim cosL2 As Double, L2rd As Double
     Dim cosLater As Double, Later_rd As Double, Later_rd_B As Double
-    Dim latStart As Integer, lonStart As Integer, n As Integer, Zelle As Integer, richtung As Integer
+    Dim n As Integer, richtung As Integer
     Dim horaTest As Integer
-    Dim EME As Integer, raioShort As Integer, laterShort As Integer
+    Dim raioShort As Integer, laterShort As Integer
 
     Private Sub ConverterForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         dia.Text = DateValue(Now)
@@ -93,7 +89,7 @@ Public Class ConverterForm
             ' avoid dividing by zero. The same pattern is used for every arccos in this file.
             Rrd = Math.Atan(-cosR / Math.Sqrt(-cosR * cosR + 1)) + 2 * Math.Atan(1)
         End If
-        If longitude = poleLon And latitude = poleLat Then Rrd = 0 : Rrdx = 0
+        If longitude = poleLon And latitude = poleLat Then Rrd = 0
 
         radiograu = Rrd * 45 / Math.Atan(1)
         ' One degree of arc is taken as 111180 m. Truncating to whole metres and dividing by 1000
@@ -194,8 +190,6 @@ Public Class ConverterForm
         sector.Text = Str(richtung)
 
 
-        EME = (180 - L2grad) / 30
-
         Later_rd = latergrad * Math.Atan(1) / 45
         ' This is the spherical law of cosines with two sides equal to Rrd and latergrad as the
         ' included angle. It gives the arc from the point to the sector's starting edge at the
@@ -246,11 +240,10 @@ Public Class ConverterForm
         ' Steps of 0.02 mean about 50 passes per km of radius. Example: a radius of 100 km can
         ' take 5001 passes.
         For raioNew = Val(raioString) To 0 Step -0.02
-            Dim laterNew As Double, raioNewrd As Double, latergrdNew As Double, cosLaterRaio As Double, later_rd_raio As Double
+            Dim raioNewrd As Double, latergrdNew As Double, cosLaterRaio As Double, later_rd_raio As Double
             Dim latergrdRaio As Double, raioGrad As Double, LonX As Double, LatY As Double
             Dim laterString As String = ""
             sectorNo = Val(sector.Text)
-            laterNew = raioNew
             For n = 1 To Len(minutes.Text)
                 laterChar = Mid(minutes.Text, n, 1)
                 If laterChar = "," Then laterChar = "."
@@ -344,7 +337,7 @@ Public Class ConverterForm
                 + 2 * Math.Atan(1)
             End If
 
-            If longitude = poleLon And latitude = poleLat Then Rrd = 0 : Rrdx = 0
+            If longitude = poleLon And latitude = poleLat Then Rrd = 0
 
             radiograu = Rrd * 45 / Math.Atan(1)
             raio = Int(radiograu * 1111.8) / 100
